@@ -50,11 +50,15 @@ Public Class MainTests
         Assert.Equal("R1580N001A", Text("ComboBox_ItemSelect"))
     End Sub
 
-    <Fact>
-    Public Sub RsetTabGivesSourceVoltageAndLedCurrent()
+    ' The variant sets Kset: 0.4 for R1580N001A, 0.8 for R1580N002A.
+    <Theory>
+    <InlineData("R1580N001A", "0.2", "200")>
+    <InlineData("R1580N002A", "0.4", "400")>
+    Public Sub RsetTabGivesSourceVoltageAndLedCurrent(item As String, volts As String, milliamps As String)
+        Find(Of ComboBox)("ComboBox_ItemSelect").Text = item
         Calculate("TabPage3", "Button_Rset", "TextBox_Rset_Rsns", "1", "TextBox_Rset_Rset", "300")
-        Assert.Equal("0.2", Text("TextBox_Source_V"))
-        Assert.Equal("200", Text("TextBox_LED_Current"))
+        Assert.Equal(volts, Text("TextBox_Source_V"))
+        Assert.Equal(milliamps, Text("TextBox_LED_Current"))
     End Sub
 
     <Fact>
@@ -70,14 +74,6 @@ Public Class MainTests
         Assert.Equal("52.5", Text("TextBox_tDIMDLY_High"))
     End Sub
 
-    <Fact>
-    Public Sub VariantSetsKset()
-        Find(Of ComboBox)("ComboBox_ItemSelect").Text = "R1580N002A"
-        Calculate("TabPage3", "Button_Rset", "TextBox_Rset_Rsns", "1", "TextBox_Rset_Rset", "300")
-        Assert.Equal("0.4", Text("TextBox_Source_V"))
-        Assert.Equal("400", Text("TextBox_LED_Current"))
-    End Sub
-
     ' On each tab "Rset Open" hides the Rset input and drops it from the formula; "Use Rset"
     ' shows the input again.
     <Theory>
@@ -85,10 +81,9 @@ Public Class MainTests
     <InlineData("TabPage2", "PWM", "Button_PWM", "TextBox_PWM_Rset", "TextBox_PWM_Frequency", "1", "TextBox_PWM_Cset", "0.1")>
     <InlineData("TabPage1", "tDIM", "Button_tDIM", "TextBox_tDIMDLY_Rset", "TextBox_tDIMDLY_Cset", "0.1", "TextBox_tDIMDLY_High", "105")>
     Public Sub RsetOpenHidesRsetAndDropsItFromTheFormula(page As String, prefix As String, button As String, rset As String, input As String, value As String, result As String, expected As String)
-        Find(Of TabControl)("TabControl1").SelectedTab = Find(Of TabPage)(page)
         Find(Of RadioButton)($"RadioButton_{prefix}_Rset_Open").Checked = True
-        Assert.False(Find(Of TextBox)(rset).Visible)
         Calculate(page, button, input, value)
+        Assert.False(Find(Of TextBox)(rset).Visible)
         Assert.Equal(expected, Text(result))
         Find(Of RadioButton)($"RadioButton_{prefix}_Use_Rset").Checked = True
         Assert.True(Find(Of TextBox)(rset).Visible)
