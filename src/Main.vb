@@ -10,7 +10,7 @@ Public Class Main
         ComboBox_ItemSelect.Text = "R1580N001A"
     End Sub
 
-    Private Sub Button1_tDIM(sender As Object, e As EventArgs) Handles Button_tDIM.Click
+    Private Sub Button_tDIM_Click(sender As Object, e As EventArgs) Handles Button_tDIM.Click
         Dim Cset_float As Single
         Dim Rset_float As Single
         Dim tDIME_Min As Single
