@@ -131,7 +131,7 @@ Public Class Main
 
     Private Sub Button_Rset_Click(sender As Object, e As EventArgs) Handles Button_Rset.Click
         Dim Kset_float As Single
-        Dim Rset_float As Single
+        Dim Source_V_float As Single
         Dim LED_Current As Single
 
         ' The combo box is a DropDownList holding only these three names, so one case always
@@ -155,11 +155,11 @@ Public Class Main
 
             ' This holds the source pin voltage in volts. For N001A with 300 kΩ, 0.4 × 300000 /
             ' 600000 gives 0.2 V.
-            Rset_float = Kset_float * Val(TextBox_Rset_Rset.Text) * 1000 / (300000 + Val(TextBox_Rset_Rset.Text) * 1000)
+            Source_V_float = Kset_float * Val(TextBox_Rset_Rset.Text) * 1000 / (300000 + Val(TextBox_Rset_Rset.Text) * 1000)
             ' Rsns is entered in ohms, so ×1000 gives mA. For 0.2 V and 1 Ω, the current is 200
             ' mA.
-            LED_Current = (Rset_float / Val(TextBox_Rset_Rsns.Text) * 1000)
-            TextBox_Source_V.Text = Rset_float
+            LED_Current = (Source_V_float / Val(TextBox_Rset_Rsns.Text) * 1000)
+            TextBox_Source_V.Text = Source_V_float
             TextBox_LED_Current.Text = LED_Current
         End If
         If RadioButton_Rset_Rset_Open.Checked Then
@@ -167,9 +167,9 @@ Public Class Main
             If (Not IsNumeric(TextBox_Rset_Rsns.Text)) Then MsgBox("Rsns text must be numeric") : Exit Sub
 
             ' With Rset open the source voltage equals Kset, for example 0.4 V.
-            Rset_float = Kset_float
-            LED_Current = (Rset_float / Val(TextBox_Rset_Rsns.Text) * 1000)
-            TextBox_Source_V.Text = Rset_float
+            Source_V_float = Kset_float
+            LED_Current = (Source_V_float / Val(TextBox_Rset_Rsns.Text) * 1000)
+            TextBox_Source_V.Text = Source_V_float
             TextBox_LED_Current.Text = LED_Current
         End If
     End Sub
