@@ -13,8 +13,8 @@ Public Class Main
     Private Sub Button_tDIM_Click(sender As Object, e As EventArgs) Handles Button_tDIM.Click
         Dim Cset_float As Single
         Dim Rset_float As Single
-        Dim tDIME_Min As Single
-        Dim tDIME_Max As Single
+        Dim tDIMDLY_Min As Single
+        Dim tDIMDLY_Max As Single
 
         If RadioButton_tDIM_Use_Rset.Checked Then
             If (TextBox_tDIMDLY_Cset.Text = "") Then MsgBox("Cset cannot be empty") : Exit Sub
@@ -34,11 +34,11 @@ Public Class Main
 
             ' Rset in parallel with 300 kΩ; ×1000 turns seconds into ms. With 0.1 uF and 300 kΩ,
             ' the parallel value is 150 kΩ, giving 37.5 ms here and 52.5 ms on the next line.
-            tDIME_Min = (2.5 * Cset_float * Rset_float * 300000 / (Rset_float + 300000)) * 1000
-            tDIME_Max = (3.5 * Cset_float * Rset_float * 300000 / (Rset_float + 300000)) * 1000
+            tDIMDLY_Min = (2.5 * Cset_float * Rset_float * 300000 / (Rset_float + 300000)) * 1000
+            tDIMDLY_Max = (3.5 * Cset_float * Rset_float * 300000 / (Rset_float + 300000)) * 1000
 
-            TextBox_tDIMDLY_Low.Text = tDIME_Min
-            TextBox_tDIMDLY_High.Text = tDIME_Max
+            TextBox_tDIMDLY_Low.Text = tDIMDLY_Min
+            TextBox_tDIMDLY_High.Text = tDIMDLY_Max
         End If
         If RadioButton_tDIM_Rset_Open.Checked Then
             If (TextBox_tDIMDLY_Cset.Text = "") Then MsgBox("Cset cannot be empty") : Exit Sub
@@ -48,11 +48,11 @@ Public Class Main
             Cset_float = Val(TextBox_tDIMDLY_Cset.Text) * 0.000001
 
             ' With Rset open only the 300 kΩ term remains; 0.1 uF gives 75 to 105 ms.
-            tDIME_Min = 2.5 * Cset_float * 300000 * 1000
-            tDIME_Max = 3.5 * Cset_float * 300000 * 1000
+            tDIMDLY_Min = 2.5 * Cset_float * 300000 * 1000
+            tDIMDLY_Max = 3.5 * Cset_float * 300000 * 1000
 
-            TextBox_tDIMDLY_Low.Text = tDIME_Min
-            TextBox_tDIMDLY_High.Text = tDIME_Max
+            TextBox_tDIMDLY_Low.Text = tDIMDLY_Min
+            TextBox_tDIMDLY_High.Text = tDIMDLY_Max
         End If
     End Sub
 
