@@ -97,7 +97,7 @@ Public Class Main
             PWM_Cset_string = (30 / PWM_Freq_float * (PWM_Rset_float + 300000)) / (PWM_Rset_float * 300000)
 
             ' The message is advisory; the computed value is still shown.
-            If (PWM_Cset_string < 0.00000001) Then MsgBox("The calculation is less than 0.01uF" & Chr(13) & Chr(10) & "Please use at least 0.01uF")
+            If (PWM_Cset_string < 0.00000001) Then MsgBox("The calculation is less than 0.01uF" & vbCrLf & "Please use at least 0.01uF")
             TextBox_PWM_Cset.Text = PWM_Cset_string * 1000000
         End If
         If RadioButton_PWM_Rset_Open.Checked Then
@@ -112,7 +112,7 @@ Public Class Main
             PWM_Cset_string = (30 / PWM_Freq_float) / 300000
             TextBox_PWM_Cset.Text = PWM_Cset_string * 1000000
 
-            If (PWM_Cset_string < 0.00000001) Then MsgBox("The calculation is less than 0.01uF" & Chr(13) & Chr(10) & "Please use at least 0.01uF")
+            If (PWM_Cset_string < 0.00000001) Then MsgBox("The calculation is less than 0.01uF" & vbCrLf & "Please use at least 0.01uF")
         End If
     End Sub
 
